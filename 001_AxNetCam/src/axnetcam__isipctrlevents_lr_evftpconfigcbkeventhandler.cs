@@ -1,0 +1,9 @@
+namespace AxNetCam
+{
+    /// <summary>
+    /// Represents the method that will handle the 'EVFtpConfigCbk' event of _ISIPCtrlEvents_LR.
+    /// </summary>
+    /// <param name="sender">The source of the event.</param>
+    /// <param name="e">An _ISIPCtrlEvents_LR_EVFtpConfigCbkEvent that contains the event data.</param>
+    public delegate void _ISIPCtrlEvents_LR_EVFtpConfigCbkEventHandler(object sender, _ISIPCtrlEvents_LR_EVFtpConfigCbkEvent e);
+}

@@ -1,0 +1,9 @@
+namespace AxNetCam
+{
+    /// <summary>
+    /// Represents the method that will handle the 'EVNetworkConfigCbk' event of _ISIPCtrlEvents_LR.
+    /// </summary>
+    /// <param name="sender">The source of the event.</param>
+    /// <param name="e">An _ISIPCtrlEvents_LR_EVNetworkConfigCbkEvent that contains the event data.</param>
+    public delegate void _ISIPCtrlEvents_LR_EVNetworkConfigCbkEventHandler(object sender, _ISIPCtrlEvents_LR_EVNetworkConfigCbkEvent e);
+}
