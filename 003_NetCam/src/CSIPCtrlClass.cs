@@ -244,5 +244,23 @@ namespace NetCam
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(36)]
         public virtual extern void LR_SetFocus();
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVSmtpConfigCbkEventHandler LR_EVSmtpConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVFtpConfigCbkEventHandler LR_EVFtpConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVSipConfigCbkEventHandler LR_EVSipConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVNetworkConfigCbkEventHandler LR_EVNetworkConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVRecordingConfigCbkEventHandler LR_EVRecordingConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVCaptionConfigCbkEventHandler LR_EVCaptionConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVMotionDetectConfigCbkEventHandler LR_EVMotionDetectConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVImageConfigCbkEventHandler LR_EVImageConfigCbk;
+
+        public virtual extern event _ISIPCtrlEvents_LR_EVDeviceConfigCbkEventHandler LR_EVDeviceConfigCbk;
     }
 }
