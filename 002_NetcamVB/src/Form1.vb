@@ -167,7 +167,7 @@ Partial Public Class Form1
         Dim quality As Integer
         Dim vbrcbr As Integer
 
-        resolution = ComboBox13.SelectedIndex
+        resolution = ComboBox13.SelectedIndex * 4
         vbrcbr = ComboBox12.SelectedIndex
         ' ComboBox11 items are the bitrate numbers themselves. The callback maps them back to an
         ' index one value at a time.
@@ -425,7 +425,7 @@ Partial Public Class Form1
         ComboBox10.SelectedIndex = e.framerate - 1
         ComboBox9.SelectedIndex = e.quality - 4
         ' Any resolution code below 4 shows as the first item and any code of 4 or above as the
-        ' second. Saving sends the index, 0 or 1.
+        ' second. Saving sends 0 for the first item and 4 for the second.
         If e.resolution < 4 Then
             ComboBox13.SelectedIndex = 0
         Else
