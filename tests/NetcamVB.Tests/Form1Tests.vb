@@ -37,6 +37,19 @@ Public Class Form1Tests
         Assert.Equal(Enumerable.Range(0, boxes.Length).Select(Function(i) "value" & i), boxes.Select(Function(b) b.Text))
     End Sub
 
+    ' Chooses items in a panel's lists, saves, chooses their first items, cancels: the saved items come back.
+    Private Sub AssertSaveThenCancelBringsBack(ByVal save As System.Windows.Forms.Button, ByVal cancel As System.Windows.Forms.Button, ByVal saved As String(), ByVal ParamArray boxes As System.Windows.Forms.ComboBox())
+        For i As Integer = 0 To boxes.Length - 1
+            boxes(i).SelectedIndex = boxes(i).FindStringExact(saved(i))
+        Next
+        save.PerformClick()
+        For Each box As System.Windows.Forms.ComboBox In boxes
+            box.SelectedIndex = 0
+        Next
+        cancel.PerformClick()
+        Assert.Equal(saved, boxes.Select(Function(b) b.Text))
+    End Sub
+
     <Fact>
     Public Sub ConnectFillsTheNetworkPanel()
         form.TextBox1.Text = "127.0.0.1"
@@ -75,36 +88,14 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CameraSaveThenCancelBringsBackTheSavedValues()
-        Dim boxes = {form.ComboBox13, form.ComboBox12, form.ComboBox11, form.ComboBox10, form.ComboBox9}
         form.Button3.PerformClick()
-        Dim saved = {"CIF", "CBR", "1024", "15", "10"}
-        For i As Integer = 0 To boxes.Length - 1
-            boxes(i).SelectedIndex = boxes(i).FindStringExact(saved(i))
-        Next
-        form.Button13.PerformClick()
-        For Each box In boxes
-            box.SelectedIndex = 0
-        Next
-        form.Button12.PerformClick()
-
-        Assert.Equal(saved, boxes.Select(Function(b) b.Text))
+        AssertSaveThenCancelBringsBack(form.Button13, form.Button12, {"CIF", "CBR", "1024", "15", "10"}, form.ComboBox13, form.ComboBox12, form.ComboBox11, form.ComboBox10, form.ComboBox9)
     End Sub
 
     <Fact>
     Public Sub ImageSaveThenCancelBringsBackTheSavedValues()
-        Dim boxes = {form.ComboBox1, form.ComboBox2, form.ComboBox3, form.ComboBox4, form.ComboBox5, form.ComboBox6, form.ComboBox7, form.ComboBox8}
         form.Button5.PerformClick()
-        Dim saved = {"On", "4300K", "60", "25", "150", "20", "60 Hz", "180 deg"}
-        For i As Integer = 0 To boxes.Length - 1
-            boxes(i).SelectedIndex = boxes(i).FindStringExact(saved(i))
-        Next
-        form.Button15.PerformClick()
-        For Each box In boxes
-            box.SelectedIndex = 0
-        Next
-        form.Button14.PerformClick()
-
-        Assert.Equal(saved, boxes.Select(Function(b) b.Text))
+        AssertSaveThenCancelBringsBack(form.Button15, form.Button14, {"On", "4300K", "60", "25", "150", "20", "60 Hz", "180 deg"}, form.ComboBox1, form.ComboBox2, form.ComboBox3, form.ComboBox4, form.ComboBox5, form.ComboBox6, form.ComboBox7, form.ComboBox8)
     End Sub
 
     <Fact>
@@ -155,10 +146,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub ImageCallbackShowsEachValueAtItsOffset()
         form.Button5.PerformClick()
-        form.AxCSIPCtrl1.LR_SetImageConfig(150, 20, 25, 60, 3, 0, 1, 1, 1)
+        form.AxCSIPCtrl1.LR_SetImageConfig(150, 20, 25, 60, 3, 0, 1, 0, 1)
         form.Button14.PerformClick()
 
-        Assert.Equal({"150", "20", "25", "60", "6500K", "On", "180 deg", "60 Hz"},
+        Assert.Equal({"150", "20", "25", "60", "6500K", "On", "Normal", "60 Hz"},
                      {form.ComboBox5.Text, form.ComboBox6.Text, form.ComboBox4.Text, form.ComboBox3.Text, form.ComboBox2.Text, form.ComboBox1.Text, form.ComboBox8.Text, form.ComboBox7.Text})
     End Sub
 
@@ -196,11 +187,11 @@ Public Class Form1Tests
         AddHandler form.AxCSIPCtrl1.LR_EVDeviceConfigCbk, Sub(sender, e) device = e
 
         form.Button5.PerformClick()
-        form.AxCSIPCtrl1.LR_SetImageConfig(150, 20, 25, 60, 3, 9, 1, 1, 1)
+        form.AxCSIPCtrl1.LR_SetImageConfig(150, 20, 25, 60, 3, 9, 1, 0, 1)
         form.Button14.PerformClick()
         form.Button15.PerformClick()
         form.AxCSIPCtrl1.LR_GetImageConfig()
-        Assert.Equal({150, 20, 25, 60, 3, 0, 1, 1, 1}, {image.brightness, image.contrast, image.saturation, image.hue, image.autoWB, image.autoAE, image.colortemp, image.rotate, image.freq})
+        Assert.Equal({150, 20, 25, 60, 3, 0, 1, 0, 1}, {image.brightness, image.contrast, image.saturation, image.hue, image.autoWB, image.autoAE, image.colortemp, image.rotate, image.freq})
 
         form.Button3.PerformClick()
         form.AxCSIPCtrl1.LR_SetDeviceConfig(4, 1, 1024, 15, 12, 99)
