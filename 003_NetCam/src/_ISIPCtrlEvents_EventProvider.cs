@@ -101,8 +101,9 @@ namespace NetCam
             try
             {
                 // The count is taken before any removal. The last-listener test below depends on
-                // this pre-removal value.
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                // this pre-removal value. With no list, before the first add or after the last
+                // remove, the count is 0 and nothing is removed.
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -176,7 +177,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -237,7 +238,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -297,7 +298,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -357,7 +358,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -417,7 +418,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -477,7 +478,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -537,7 +538,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
@@ -597,7 +598,7 @@ namespace NetCam
             Monitor.Enter(this);
             try
             {
-                int nSinkCount = m_aEventSinkHelpers.Count;
+                int nSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < nSinkCount; i++)
                 {
