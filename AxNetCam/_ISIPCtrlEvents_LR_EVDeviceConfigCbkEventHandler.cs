@@ -1,7 +1,7 @@
 namespace AxNetCam
 {
     /// <summary>
-    /// Represents the method that will handle the 'EVDeviceConfigCbk' event of _ISIPCtrlEvents_LR.
+    /// Represents the method that will handle the 'LR_EVDeviceConfigCbk' event of AxCSIPCtrl.
     /// </summary>
     /// <param name="sender">The source of the event.</param>
     /// <param name="e">An _ISIPCtrlEvents_LR_EVDeviceConfigCbkEvent that contains the event data.</param>

@@ -1,7 +1,7 @@
 namespace AxNetCam
 {
     /// <summary>
-    /// Represents the method that will handle the 'EVMotionDetectConfigCbk' event of _ISIPCtrlEvents_LR.
+    /// Represents the method that will handle the 'LR_EVMotionDetectConfigCbk' event of AxCSIPCtrl.
     /// </summary>
     /// <param name="sender">The source of the event.</param>
     /// <param name="e">An _ISIPCtrlEvents_LR_EVMotionDetectConfigCbkEvent that contains the event data.</param>

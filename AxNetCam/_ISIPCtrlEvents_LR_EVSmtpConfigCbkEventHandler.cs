@@ -1,7 +1,7 @@
 namespace AxNetCam
 {
     /// <summary>
-    /// Represents the method that will handle the 'EVSmtpConfigCbk' event of _ISIPCtrlEvents_LR.
+    /// Represents the method that will handle the 'LR_EVSmtpConfigCbk' event of AxCSIPCtrl.
     /// </summary>
     /// <param name="sender">The source of the event.</param>
     /// <param name="e">An _ISIPCtrlEvents_LR_EVSmtpConfigCbkEvent that contains the event data.</param>
