@@ -8,8 +8,8 @@ namespace NetCam
     /// </summary>
     [global::System.Runtime.InteropServices.ComImportAttribute()]
     [global::System.Runtime.InteropServices.GuidAttribute("8E2D0D74-4FDC-4C41-ABF6-4CFCD015E0C1")]
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute((short)2)]
-    [global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
+    [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("NetCam._ISIPCtrlEvents\0\0")]
     public class CSIPCtrlClass : NetCam.ISIPCtrl, NetCam.CSIPCtrl, NetCam._ISIPCtrlEvents_Event
     {
