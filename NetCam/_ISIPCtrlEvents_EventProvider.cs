@@ -46,18 +46,18 @@ namespace NetCam
         // and creates the list of advise sinks
         private void Init()
         {
-            UCOMIConnectionPoint tmp = null;
-            // These bytes form the IID of the source interface whose connection point is
-            // requested. The sink helper must implement that same interface for Advise to succeed.
-            Guid tmpGuid = new Guid(new byte[] { 231, 245, 40, 59, 206, 249, 107, 70, 164, 37, 23, 153, 51, 116, 133, 147 });
+            UCOMIConnectionPoint connectionPoint = null;
+            // The IID of the source interface whose connection point is requested. The sink helper
+            // must implement that same interface for Advise to succeed.
+            Guid iid = typeof(_ISIPCtrlEvents).GUID;
 
             // If the container does not support this IID, the call fails and m_ConnectionPoint
             // stays null, so a later add tries Init again.
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out tmp);
+            m_ConnectionPointContainer.FindConnectionPoint(ref iid, out connectionPoint);
 
             // The connection point and the list are set together. While one is non-null, the other
             // is too.
-            m_ConnectionPoint = tmp;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
 
