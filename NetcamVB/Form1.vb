@@ -179,7 +179,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim temp_ipmode As String
+        Dim temp_ipmode As Integer
         Dim temp_ipaddr As String
         Dim temp_submask As String
         Dim temp_defgateway As String
@@ -188,8 +188,7 @@ Partial Public Class Form1
         Dim temp_pppoeusername As String
         Dim temp_pppoepassword As String
 
-        ' The codes are 1 DHCP, 0 static IP and 2 PPPoE, the same as in the network callback. The
-        ' string is turned back into an integer by CInt when it is sent.
+        ' The codes are 1 DHCP, 0 static IP and 2 PPPoE, the same as in the network callback.
         If RadioButton1.Checked = True Then
             temp_ipmode = 1
         ElseIf RadioButton2.Checked = True Then
@@ -206,7 +205,7 @@ Partial Public Class Form1
         temp_pppoeusername = TextBox8.Text
         temp_pppoepassword = TextBox9.Text
 
-        AxCSIPCtrl1.LR_SetNetworkConfig(CInt(temp_ipmode), temp_ipaddr, temp_submask, temp_defgateway, temp_primarydns, temp_secondarydns, temp_pppoeusername, temp_pppoepassword)
+        AxCSIPCtrl1.LR_SetNetworkConfig(temp_ipmode, temp_ipaddr, temp_submask, temp_defgateway, temp_primarydns, temp_secondarydns, temp_pppoeusername, temp_pppoepassword)
     End Sub
 
 #End Region
