@@ -82,7 +82,7 @@ Partial Public Class Form1
         PanelPTZ.Visible = False
     End Sub
 
-#Region " Button to Pannel "
+#Region " Button to Panel "
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Get calls return no data here. The values arrive later through the matching LR_EV...Cbk
